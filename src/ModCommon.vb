@@ -23,10 +23,10 @@ Module ModCommon
 		Pause = New ClsTimeDelay
 		
 		'load the driver with the proper driver
-		VXM.LoadDriver(CStr(VB6.GetPath() & "\Velmex VXM Serial Driver.dll"))
+		VXM.LoadDriver(VB6.GetPath() & "\Velmex VXM Serial Driver.dll")
 		
 		'load vxm commands
-		VxmFilter.LoadDll(CStr(VB6.GetPath() & "\Velmex VXM Commands.dll"))
+		VxmFilter.LoadDll(VB6.GetPath() & "\Velmex VXM Commands.dll")
 	End Sub
 	
 	''' <summary>
