@@ -55,12 +55,7 @@ Friend Class FrmAutoReversePotSpeed
 	End Sub
 	
 	Private Sub FrmAutoReversePotSpeed_Closing(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-		' Cancel is only carried across EndMain unchanged; EndMain runs on every Closing event.
-		Dim Cancel As Short = eventArgs.Cancel
-		
 		EndMain()
-		
-		eventArgs.Cancel = Cancel
 	End Sub
 	
 	Private Sub CmdExampleRun_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CmdExampleRun.Click
