@@ -20,7 +20,6 @@ Partial Class FrmAutoReversePotSpeed
 	Public WithEvents LblCommandsSent As System.Windows.Forms.Label
 	
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
-        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(FrmAutoReversePotSpeed))
         Me.components = New System.ComponentModel.Container()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(components)
         Me.ToolTip1.Active = True
